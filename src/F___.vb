@@ -27,13 +27,13 @@ Public Class F_設定
             Dim xml_path As String = Application.StartupPath & "\xml\" & FILENAME
 
             'ヒント
-            ck_スタートヒント.Checked = sub_XML設定参照(xml_path, "")
+            ck_スタートヒント.Checked = sub_XML設定参照(xml_path, "ヒント")
 
             'GoogleEath開く
-            ck_GoogleEath開く.Checked = sub_XML設定参照(xml_path, "")
+            ck_GoogleEath開く.Checked = sub_XML設定参照(xml_path, "GoogleEarth開く")
 
             'Web右クリック
-            ck_Web右クリック.Checked = sub_XML設定参照(xml_path, "")
+            ck_Web右クリック.Checked = sub_XML設定参照(xml_path, "Web右クリック")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー発生！！（Butt_設定_Click）", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

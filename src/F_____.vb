@@ -37,18 +37,18 @@ Public Class F_地図表示
             strPass = Application.StartupPath & "\xml\Setting.config"
 
             '地図中心座標:緯度
-            txt_緯度.Text = XML_Edit.sub_XML設定参照(strPass, "")
+            txt_緯度.Text = XML_Edit.sub_XML設定参照(strPass, "地図中心緯度")
             '地図中心座標:経度
-            txt_経度.Text = XML_Edit.sub_XML設定参照(strPass, "")
+            txt_経度.Text = XML_Edit.sub_XML設定参照(strPass, "地図中心経度")
             '初期ズームレベル
-            Stla_ズーム.Text = XML_Edit.sub_XML設定参照(strPass, "")
+            Stla_ズーム.Text = XML_Edit.sub_XML設定参照(strPass, "ズームレベル")
             '円の半径
-            txt_円の半径.Text = XML_Edit.sub_XML設定参照(strPass, "")
+            txt_円の半径.Text = XML_Edit.sub_XML設定参照(strPass, "円の半径")
             '円の色R G B の文字列を参照、これを色に変換
-            txt_円の色.BackColor = Color.FromArgb(XML_Edit.sub_XML設定参照(strPass, ""), XML_Edit.sub_XML設定参照(strPass, ""), XML_Edit.sub_XML設定参照(strPass, ""))
+            txt_円の色.BackColor = Color.FromArgb(XML_Edit.sub_XML設定参照(strPass, "円の色R"), XML_Edit.sub_XML設定参照(strPass, "円の色G"), XML_Edit.sub_XML設定参照(strPass, "円の色B"))
             '円の透明度
-            txt_透明度.Text = XML_Edit.sub_XML設定参照(strPass, "")
-            Web_地図表示.IsWebBrowserContextMenuEnabled = XML_Edit.sub_XML設定参照(strPass, "")
+            txt_透明度.Text = XML_Edit.sub_XML設定参照(strPass, "円の透明度")
+            Web_地図表示.IsWebBrowserContextMenuEnabled = XML_Edit.sub_XML設定参照(strPass, "Web右クリック")
             Radio_地理院地図.Checked = True
             Radio_地理院地図.PerformClick()
 
