@@ -71,7 +71,7 @@ Friend Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         Assert.True(t.Join(30000), "the program did not close; steps left: " & String.Join(", ", queue.Select(Function(s) s.Key)))
-        If failure IsNot Nothing Then Throw New Exception("step failed: " & failure.Message, failure)
+        If failure IsNot Nothing Then Throw New Exception("step failed: " & failure.GetBaseException().ToString(), failure)
         Assert.Empty(queue)
     End Sub
 
@@ -94,25 +94,6 @@ Friend Module Ui
         Next
         doc.Save(SettingFile)
     End Sub
-
-    ' Points the desktop's opener (xdg-open, through BROWSER) at a script that records each address it is given.
-    Friend Function RecordOpener() As String
-        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Dim script = Path.Combine(dir, "open.sh"), record = Path.Combine(dir, "opened.txt")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & record & "'" & vbLf)
-        Process.Start("chmod", "+x '" & script & "'").WaitForExit()
-        Environment.SetEnvironmentVariable("BROWSER", script)
-        Return record
-    End Function
-
-    ' The addresses the opener was given, once count of them have come or ten seconds have passed.
-    Friend Function Opened(record As String, count As Integer) As String()
-        For i = 1 To 100
-            If File.Exists(record) AndAlso File.ReadAllLines(record).Length >= count Then Exit For
-            Thread.Sleep(100)
-        Next
-        Return If(File.Exists(record), File.ReadAllLines(record), New String() {})
-    End Function
 
     ' Raises a protected event method, as a click of the user would.
     Friend Sub Raise(target As Object, method As String, e As EventArgs)
