@@ -55,7 +55,7 @@ Public Class SettingsTests
         WriteSettings("地図中心緯度", "35.5", "地図中心経度", "139.5", "ズームレベル", "12", "円の半径", "5", "円の色R", "0",
                       "円の色G", "0", "円の色B", "255", "円の透明度", "20", "ヒント", "True", "GoogleEarth開く", "False", "Web右クリック", "True")
         InSettingsDialog(Sub(d)
-                             DirectCast(F_地図表示FromOpenForms().Web_地図表示.ObjectForScripting, Cls_地図表示).sub_円の座標登録(35.5, 139.5)
+                             DirectCast(MainWindow().Web_地図表示.ObjectForScripting, Cls_地図表示).sub_円の座標登録(35.5, 139.5)
                              d.Butt_初期値.PerformClick()
                              Assert.False(d.ck_スタートヒント.Checked)
                              Assert.True(d.ck_GoogleEath開く.Checked)
@@ -63,12 +63,7 @@ Public Class SettingsTests
                              d.Butt_キャンセル.PerformClick()
                          End Sub,
                          Sub(m)
-                             Assert.Equal("42.868139", m.txt_緯度.Text)
-                             Assert.Equal("142.860255", m.txt_経度.Text)
-                             Assert.Equal("6", m.Stla_ズーム.Text)
-                             Assert.Equal("40", m.txt_円の半径.Text)
-                             Assert.Equal(Color.FromArgb(255, 128, 128).ToArgb(), m.txt_円の色.BackColor.ToArgb())
-                             Assert.Equal("60", m.txt_透明度.Text)
+                             AssertMapValues(m, "42.868139", "142.860255", "6", "40", Color.FromArgb(255, 128, 128), "60")
                              Assert.False(m.Butt_円のKML作成.Enabled)
                          End Sub)
         Dim defaults = XDocument.Load(SettingFile).ToString()
@@ -76,7 +71,7 @@ Public Class SettingsTests
         Assert.Equal(XDocument.Load(SettingFile).ToString(), defaults)
     End Sub
 
-    Private Shared Function F_地図表示FromOpenForms() As F_地図表示
+    Private Shared Function MainWindow() As F_地図表示
         Return Application.OpenForms.OfType(Of F_地図表示)().Single()
     End Function
 

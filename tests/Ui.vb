@@ -95,6 +95,12 @@ Friend Module Ui
         doc.Save(SettingFile)
     End Sub
 
+    ' The main window's centre, zoom, radius, colour and opacity.
+    Friend Sub AssertMapValues(m As F_地図表示, lat As String, lng As String, zoom As String, radius As String, colour As Color, opacity As String)
+        Assert.Equal({lat, lng, zoom, radius, opacity}, {m.txt_緯度.Text, m.txt_経度.Text, m.Stla_ズーム.Text, m.txt_円の半径.Text, m.txt_透明度.Text})
+        Assert.Equal(colour.ToArgb(), m.txt_円の色.BackColor.ToArgb())
+    End Sub
+
     ' Raises a protected event method, as a click of the user would.
     Friend Sub Raise(target As Object, method As String, e As EventArgs)
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic,
