@@ -3,8 +3,6 @@ Imports 地図から円を書く
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Starts the program through its own entry point on a UI thread of its own (the forms are per thread)
-' and plays the steps: each waits until the newest open form's type name or caption is its key, then acts on it.
 ' Each test class starts from its own settings and leaves no settings file behind.
 Public MustInherit Class ProgramTest
     Implements IDisposable
@@ -13,6 +11,8 @@ Public MustInherit Class ProgramTest
     End Sub
 End Class
 
+' Starts the program through its own entry point on a UI thread of its own (the forms are per thread)
+' and plays the steps: each waits until the newest open form's type name or caption is its key, then acts on it.
 Friend Module Ui
     Friend ReadOnly SettingFile As String = Path.Combine(Application.StartupPath, "xml", "Setting.config")
 
