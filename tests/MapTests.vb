@@ -76,12 +76,6 @@ Public Class MapTests
         Dim kml = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".kml")
         Dim rows = {"142.5,43.2", "142.6,43.1", "142.5,43.2"}
         Dim message As String = Nothing
-        Dim saveAs = [Step]("KMLファイルの保存先", Sub(d)
-                                           Dim name = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
-                                           name.Text = kml
-                                           d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                                       End Sub)
-        Dim click = [Step]("F_地図表示", Sub(f) DirectCast(f, F_地図表示).Butt_円のKML作成.PerformClick())
         RunProgram([Step]("F_地図表示", Sub(f)
                                            Dim m = DirectCast(f, F_地図表示)
                                            m.txt_円の色.BackColor = Color.FromArgb(&H11, &H22, &H33)
@@ -98,7 +92,12 @@ Public Class MapTests
                                          Assert.False(File.Exists(kml))
                                          b.DialogResult = DialogResult.OK
                                      End Sub),
-                   click, saveAs,
+                   [Step]("F_地図表示", Sub(f) DirectCast(f, F_地図表示).Butt_円のKML作成.PerformClick()),
+                   [Step]("KMLファイルの保存先", Sub(d)
+                                           Dim name = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                           name.Text = kml
+                                           d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                       End Sub),
                    [Step]("KML保存完了", Sub(b)
                                            message = MessageText(b)
                                            b.DialogResult = DialogResult.OK
