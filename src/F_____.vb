@@ -377,15 +377,27 @@ Public Class F_地図表示
 
     Private Sub txt_円の半径_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles txt_円の半径.TextChanged
-        Call sub_OpenLayers表示()
+        Try
+            Call sub_OpenLayers表示()
+        Catch ex As Exception
+            MessageBox.Show("エラー発生（txt_円の半径_TextChanged）" & vbCr & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub txt_円の色_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_円の色.BackColorChanged
-        Call sub_OpenLayers表示()
+        Try
+            Call sub_OpenLayers表示()
+        Catch ex As Exception
+            MessageBox.Show("エラー発生（txt_円の色_BackColorChanged）" & vbCr & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub txt_透明度_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_透明度.TextChanged
-        Call sub_OpenLayers表示()
+        Try
+            Call sub_OpenLayers表示()
+        Catch ex As Exception
+            MessageBox.Show("エラー発生（txt_透明度_TextChanged）" & vbCr & ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Radio_OSM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_OSM.CheckedChanged

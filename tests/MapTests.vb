@@ -72,6 +72,26 @@ Public Class MapTests
     End Sub
 
     <Fact>
+    Public Sub EmptyOpacityOrLatitudeShowsAnErrorAndTheProgramGoesOn()
+        Dim messages As New List(Of String)
+        Dim errorBox = [Step]("エラー", Sub(b)
+                                          messages.Add(MessageText(b))
+                                          b.DialogResult = DialogResult.OK
+                                      End Sub)
+        RunProgram([Step]("F_地図表示", Sub(f)
+                                           Dim m = DirectCast(f, F_地図表示)
+                                           m.txt_透明度.Text = ""
+                                           m.txt_透明度.Text = "60"
+                                           m.txt_緯度.Text = ""
+                                           m.txt_円の半径.Text = "4"
+                                           m.txt_円の色.BackColor = Color.FromArgb(0, 0, 255)
+                                       End Sub),
+                   errorBox, errorBox, errorBox, CloseMain(0), CloseMain(1))
+        Assert.Equal({"txt_透明度_TextChanged", "txt_円の半径_TextChanged", "txt_円の色_BackColorChanged"},
+                     messages.Select(Function(t) t.Split("（"c, "）"c)(1)))
+    End Sub
+
+    <Fact>
     Public Sub KmlButtonCancelsOrSavesTheCircleWithItsStyle()
         Dim kml = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".kml")
         Dim rows = {"142.5,43.2", "142.6,43.1", "142.5,43.2"}

@@ -13,6 +13,7 @@ End Class
 
 ' Starts the program through its own entry point on a UI thread of its own (the forms are per thread)
 ' and plays the steps: each waits until the newest open form's type name or caption is its key, then acts on it.
+' An error box that no step expects fails the run.
 Friend Module Ui
     Friend ReadOnly SettingFile As String = Path.Combine(Application.StartupPath, "xml", "Setting.config")
 
@@ -47,8 +48,6 @@ Friend Module Ui
                                 closing = top
                                 top.BeginInvoke(Sub() top.Close())
                             End If
-                        ElseIf top.Text.StartsWith("エラー") Then
-                            failure = New Exception(top.Text & ": " & MessageText(top))
                         ElseIf queue.Count > 0 AndAlso (top.GetType().Name = queue.Peek().Key OrElse top.Text = queue.Peek().Key) Then
                             Dim s = queue.Dequeue()
                             top.BeginInvoke(Sub()
@@ -58,6 +57,8 @@ Friend Module Ui
                                                     failure = ex
                                                 End Try
                                             End Sub)
+                        ElseIf top.Text.StartsWith("エラー") Then
+                            failure = New Exception(top.Text & ": " & MessageText(top))
                         End If
                     End Sub
                 tm.Start()
