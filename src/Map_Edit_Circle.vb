@@ -33,7 +33,7 @@ Public Class Cls_地図表示
         With F_地図表示
             .STLa_緯度.Text = Format(lat, "###.######").ToString
             .StLa_経度.Text = Format(lng, "###.######").ToString
-            .Stla_ズーム.Text = Format(myzoom, "#").ToString
+            .Stla_ズーム.Text = Format(myzoom, "0").ToString
         End With
     End Sub
 

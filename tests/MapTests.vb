@@ -23,6 +23,8 @@ Public Class MapTests
                          Assert.Equal("35.681236", m.STLa_緯度.Text)
                          Assert.Equal("139.767125", m.StLa_経度.Text)
                          Assert.Equal("14", m.Stla_ズーム.Text)
+                         page.MouseMove(35.681236, 139.767125, 0)
+                         Assert.Equal("0", m.Stla_ズーム.Text)
                          page.MapDrag(43.0621, 141.354376)
                          Assert.Equal("43.0621", m.txt_緯度.Text)
                          Assert.Equal("141.354376", m.txt_経度.Text)
