@@ -65,11 +65,11 @@ Public Class Cls_地図表示
             ' カラメーターが適当でないとエラーが発生する。
             If .txt_マーカー緯度.Text <> "" Then
                 ' ズーム変更なし ("")
-                Dim args As Object() = {CDbl(.STLa_緯度.Text), CDbl(.StLa_経度.Text), ""}
+                Dim args As Object() = {CDbl(.txt_マーカー緯度.Text), CDbl(.txt_マーカー経度.Text), ""}
                 .Web_地図表示.Document.InvokeScript("moveToPoint", args)
 
                 ' 円の中心を移動
-                Dim args2 As Object() = {CDbl(.STLa_緯度.Text), CDbl(.StLa_経度.Text), CDbl(.txt_円の半径.Text) * 1000}
+                Dim args2 As Object() = {CDbl(.txt_マーカー緯度.Text), CDbl(.txt_マーカー経度.Text), CDbl(.txt_円の半径.Text) * 1000}
                 .Web_地図表示.Document.InvokeScript("makeCircle", args2)
 
             End If
