@@ -1,4 +1,3 @@
-#If Not CscUnsupported Then
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 
@@ -77,4 +76,3 @@ Public Class Cls_地図表示
     End Sub
    
 End Class
-#End If
