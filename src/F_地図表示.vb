@@ -31,7 +31,7 @@ Public Class F_地図表示
             Dim strPass As String
             If (File.Exists(Application.StartupPath & "\xml\Setting.config")) Then
             Else
-                Dim di As DirectoryInfo = Directory.CreateDirectory(Application.StartupPath & "\xml")
+                Directory.CreateDirectory(Application.StartupPath & "\xml")
                 Call XML_Edit.sub_xml設定ファイル作成(Application.StartupPath)
             End If
             strPass = Application.StartupPath & "\xml\Setting.config"
@@ -420,7 +420,7 @@ Public Class F_地図表示
 
             If XML_Edit.sub_XML設定参照(Application.StartupPath & "\xml\Setting.config", "GoogleEarth開く") = "True" Then
                 MessageBox.Show("KMLが保存されました。", "KML保存完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(SaveFileDialog_KML.FileName)
+                System.Diagnostics.Process.Start(SaveFileDialog_KML.FileName)
             Else
                 MessageBox.Show("保存されました。" & vbCrLf _
                 & "GoogleEarthなどにファイルを追加して、使用してください。", "KML保存完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
