@@ -22,25 +22,25 @@ Public Class Cls_地図表示
             .Web_地図表示.Document.InvokeScript("makeCircle", args2)
 
             ' This format rounds to six decimals and drops a leading zero: 0.5 shows as ".5".
-            .txt_マーカー緯度.Text = Format(lat, "###.######").ToString
-            .txt_マーカー経度.Text = Format(lng, "###.######").ToString
+            .txt_マーカー緯度.Text = Format(lat, "###.######")
+            .txt_マーカー経度.Text = Format(lng, "###.######")
         End With
     End Sub
 
     '   地図上でマウスを移動させた場合に発生
     Public Sub MouseMove(ByVal lat As Double, ByVal lng As Double, ByVal myzoom As Integer)
         With F_地図表示
-            .STLa_緯度.Text = Format(lat, "###.######").ToString
-            .StLa_経度.Text = Format(lng, "###.######").ToString
-            .Stla_ズーム.Text = Format(myzoom, "0").ToString
+            .STLa_緯度.Text = Format(lat, "###.######")
+            .StLa_経度.Text = Format(lng, "###.######")
+            .Stla_ズーム.Text = Format(myzoom, "0")
         End With
     End Sub
 
     '   地図をドラッグした場合に発生
     Public Sub MapDrag(ByVal lat As Double, ByVal lng As Double)
         With F_地図表示
-            .txt_緯度.Text = Format(lat, "###.######").ToString
-            .txt_経度.Text = Format(lng, "###.######").ToString
+            .txt_緯度.Text = Format(lat, "###.######")
+            .txt_経度.Text = Format(lng, "###.######")
         End With
     End Sub
 
@@ -52,7 +52,7 @@ Public Class Cls_地図表示
         With F_地図表示
             .Butt_円のKML作成.Enabled = True
             ' Longitude comes first, the order KML coordinates use.
-            .List_円の座標.Items.Add(Format(lng, "###.######").ToString & "," & Format(lat, "###.######").ToString)
+            .List_円の座標.Items.Add(Format(lng, "###.######") & "," & Format(lat, "###.######"))
         End With
     End Sub
 
